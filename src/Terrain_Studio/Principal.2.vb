@@ -151,9 +151,14 @@ Partial Public Class Principal
 
     End Sub
 
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Timer2.Stop()
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
 
-        About_us.Show()
+        Clearing.Show()
     End Sub
 
     Private Sub ToolStrip1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStrip1.MouseDown
@@ -646,13 +651,6 @@ Partial Public Class Principal
         Terrain.PictureBox2.BorderStyle = BorderStyle.None
         Terrain.PictureBox3.BorderStyle = BorderStyle.None
         Terrain.PictureBox4.BorderStyle = BorderStyle.None
-        Dim rec As Rectangle = Screen.PrimaryScreen.Bounds
-        Dim bmp As Bitmap = New Bitmap(rec.Width, rec.Height, Imaging.PixelFormat.Format32bppArgb)
-        Dim g As Graphics = Graphics.FromImage(bmp)
-        ' Here the screen is copied before the Terrain form is resized, placed and has its
-        ' pictures toggled, so none of the changes made below it appear in the saved image.
-        g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
-        PictureBox6.Image = bmp
         Terrain.Size = PictureBox27.Size
         Terrain.Anchor = PictureBox27.Anchor
         Terrain.Top = 0
@@ -661,7 +659,13 @@ Partial Public Class Principal
         Terrain.PictureBox14.Visible = False
         Terrain.PictureBox15.Visible = True
         Terrain.PictureBox12.Visible = False
-        rec = Screen.PrimaryScreen.Bounds
+        Dim rec As Rectangle = Screen.PrimaryScreen.Bounds
+        Dim bmp As Bitmap = New Bitmap(rec.Width, rec.Height, Imaging.PixelFormat.Format32bppArgb)
+        Dim g As Graphics = Graphics.FromImage(bmp)
+        ' The screen is copied after the Terrain form is resized, placed and has its pictures
+        ' toggled, so the saved image shows it as placed.
+        g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
+        PictureBox6.Image = bmp
         Try
             SaveFileDialog1.Title = "Save File"
             SaveFileDialog1.FileName = TextBox5.Text

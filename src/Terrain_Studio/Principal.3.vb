@@ -146,6 +146,7 @@ Partial Public Class Principal
         TextBox2.Visible = False
         TextBox2.Text = "Name"
         PictureBox3.Visible = False
+        LineShape4.Visible = False
     End Sub
 
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click

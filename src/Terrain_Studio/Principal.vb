@@ -11,7 +11,7 @@ Partial Public Class Principal
     ''' <summary>
     ''' Closing this window also closes Splash_Screen2.
     ''' </summary>
-    Private Sub Principal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Principal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Splash_Screen2.Close()
     End Sub
 
@@ -92,7 +92,7 @@ Partial Public Class Principal
 
     End Sub
 
-    Private Sub EditBackgroundToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditBackgroundToolStripMenuItem.Click
+    Private Sub EditBackgroundToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditBackgroundToolStripMenuItem.Click, EditBackgroundToolStripMenuItem1.Click
         Background.Show()
     End Sub
 
@@ -150,7 +150,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        Terrain.PictureBox3.Image = PictureBox3.Image
+        Terrain.PictureBox2.Image = PictureBox2.Image
     End Sub
 
     Private Sub picturebox3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.DoubleClick
@@ -193,7 +193,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub AboutTerrainStudioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutTerrainStudioToolStripMenuItem.Click
-        About_us.Show()
+        Clearing.Show()
 
     End Sub
 
@@ -308,9 +308,9 @@ Partial Public Class Principal
 
 
     ''' <summary>
-    ''' Saves the command text. File.AppendText adds to the end of an existing file, so saving twice
-    ''' to the same name stores the text twice. The dialog result is not checked: on cancel FileName
-    ''' is empty, AppendText throws, the catch swallows it, and nothing is written.
+    ''' Saves the command text. File.CreateText writes the file afresh, so saving twice to the same
+    ''' name stores the text once. The dialog result is not checked: on cancel FileName is empty,
+    ''' CreateText throws, the catch swallows it, and nothing is written.
     ''' </summary>
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
 
@@ -321,7 +321,7 @@ Partial Public Class Principal
         Dialogo.Title = "Guardar como"
         Dialogo.ShowDialog(Me)
         Try
-            Archivo = File.AppendText(Dialogo.FileName)
+            Archivo = File.CreateText(Dialogo.FileName)
             Archivo.Write(Code.RichTextBox1.Text)
             Archivo.Flush()
             Archivo.Close()

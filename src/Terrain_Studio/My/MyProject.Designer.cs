@@ -1,5 +1,9 @@
 using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
+using Form1 = Terrain_Studio.Principal;
+using Interfaz = Terrain_Studio.Principal;
+using MyApplication = Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase;
+using MyComputer = Microsoft.VisualBasic.Devices.Computer;
 
 namespace terrain_studio.My
 {

@@ -55,4 +55,42 @@ Module Ui
         Reloj.Start()
     End Sub
 
+    ''' <summary>The program's Principal, shown as the splash shows it.</summary>
+    Function Shown() As Principal
+        Dim P As Principal = Forms.Principal
+        P.Show()
+        Return P
+    End Function
+
+    ''' <summary>Raises a control's event through its protected On... method, as a user's mouse does.</summary>
+    Sub Raise(ByVal Control As Object, ByVal Evento As String, Optional ByVal e As EventArgs = Nothing)
+        Control.GetType().GetMethod("On" & Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(Control, {If(e, EventArgs.Empty)})
+    End Sub
+
+    Function Left(Optional ByVal X As Integer = 0, Optional ByVal Y As Integer = 0) As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, 1, X, Y, 0)
+    End Function
+
+    ''' <summary>Answers the next file dialog with a file name, as a user types it and presses Open or Save.</summary>
+    Sub Choose(ByVal Archivo As String)
+        Answer(Sub(f)
+                   f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Archivo
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub)
+    End Sub
+
+    ''' <summary>A new PNG file of one colour.</summary>
+    Function Png(ByVal Color As Color, Optional ByVal Ancho As Integer = 40, Optional ByVal Alto As Integer = 30) As String
+        Dim Archivo = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using Imagen As New Bitmap(Ancho, Alto), g = Graphics.FromImage(Imagen)
+            g.Clear(Color)
+            Imagen.Save(Archivo, Imaging.ImageFormat.Png)
+        End Using
+        Return Archivo
+    End Function
+
+    Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).FirstOrDefault()
+    End Function
+
 End Module

@@ -50,6 +50,9 @@ Module Ui
                                    Dim Nuevo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso Not Antes.Contains(f))
                                    If Nuevo Is Nothing Then Return
                                    Reloj.Dispose()
+                                   ' Mono's file dialog makes thumbnails on a thread that waits for this one: let it finish first.
+                                   Dim Espera = Date.Now.AddMilliseconds(300)
+                                   Until(Function() Date.Now > Espera)
                                    Action(Nuevo)
                                End Sub
         Reloj.Start()
@@ -72,21 +75,34 @@ Module Ui
     End Function
 
     ''' <summary>Answers the next file dialog with a file name, as a user types it and presses Open or Save.</summary>
-    Sub Choose(ByVal Archivo As String)
+    Sub Choose(ByVal Archivo As String, Optional ByVal Replace As Boolean = False)
         Answer(Sub(f)
                    f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Archivo
+                   If Replace Then Answer(Sub(m) m.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick())
                    f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                End Sub)
     End Sub
 
     ''' <summary>A new PNG file of one colour.</summary>
     Function Png(ByVal Color As Color, Optional ByVal Ancho As Integer = 40, Optional ByVal Alto As Integer = 30) As String
-        Dim Archivo = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Dim Archivo = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "Layer.png")
         Using Imagen As New Bitmap(Ancho, Alto), g = Graphics.FromImage(Imagen)
             g.Clear(Color)
             Imagen.Save(Archivo, Imaging.ImageFormat.Png)
         End Using
         Return Archivo
+    End Function
+
+    ''' <summary>Clicks a button of the file or edit panels, opening its panel first as a user does.</summary>
+    Sub Press(ByVal P As Principal, ByVal Boton As Button)
+        If Boton.Parent Is P.Panel3 And Not P.Panel3.Visible Then Raise(P.PictureBox43, "Click")
+        If Boton.Parent IsNot P.Panel3 And Not P.Panel5.Visible Then Raise(P.PictureBox49, "Click")
+        If Boton.Parent Is P.Panel7 Then Raise(P.Button11, "MouseHover")
+        Boton.PerformClick()
+    End Sub
+
+    Function Color(ByVal Imagen As Image) As Color
+        Return CType(Imagen, Bitmap).GetPixel(1, 1)
     End Function
 
     Function Opened(Of T As Form)() As T

@@ -5,16 +5,14 @@ Namespace Terrain_Studio
 ''' </summary>
 Public Class Background
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        OpenFileDialog1.ShowDialog()
-    End Sub
-
     ''' <summary>
-    ''' Only a chosen file gets here, so a cancelled dialog changes nothing.
+    ''' Only a chosen file fills the slot, so a cancelled dialog changes nothing.
     ''' </summary>
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Fill(Image.FromFile(OpenFileDialog1.FileName))
-        Close()
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            Fill(Image.FromFile(OpenFileDialog1.FileName))
+            Close()
+        End If
     End Sub
 
     Protected Overridable Sub Fill(ByVal Imagen As Image)

@@ -2,33 +2,45 @@ Public Class StartTests
 
     ''' <summary>
     ''' The program starts in a domain of its own, so that its splash is made fresh, as at a real start.
+    ''' It is closed by the close picture, or by File > Exit.
     ''' </summary>
-    <Fact>
-    Public Sub SplashShowsPrincipalAndClosingItEndsTheProgram()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub SplashShowsPrincipalAndClosingItEndsTheProgram(ByVal PorMenu As Boolean)
         Dim Dominio = AppDomain.CreateDomain("Start", Nothing, AppDomain.CurrentDomain.SetupInformation)
         Try
+            Dominio.SetData("PorMenu", PorMenu)
             Dominio.DoCallBack(AddressOf Start)
+            Assert.False(Dominio.GetData("Colgado"))
+            Assert.True(Dominio.GetData("Mismo"))
+            Assert.InRange(CInt(Dominio.GetData("Cuenta")), 500, 502)
+            Assert.True(Dominio.GetData("Cerrado"))
         Finally
             AppDomain.Unload(Dominio)
         End Try
     End Sub
 
     Private Shared Sub Start()
-        Dim Visto As Principal = Nothing, PorDefecto As Principal = Nothing, Cuenta As String = Nothing
+        Dim Dominio = AppDomain.CurrentDomain
         Dim Reloj As New System.Windows.Forms.Timer With {.Interval = 20}
         AddHandler Reloj.Tick, Sub()
-                                   Visto = Application.OpenForms.OfType(Of Principal).FirstOrDefault(Function(f) f.Visible)
+                                   Dim Visto = Application.OpenForms.OfType(Of Principal).FirstOrDefault(Function(f) f.Visible)
                                    If Visto Is Nothing Then Return
                                    Reloj.Stop()
-                                   PorDefecto = Forms.m_Principal
-                                   Cuenta = Splash_Screen2.Controls("Label1").Text
-                                   Visto.Close()
+                                   Dominio.SetData("Mismo", Forms.m_Principal Is Visto)
+                                   Dominio.SetData("Cuenta", Splash_Screen2.Controls("Label1").Text)
+                                   If Dominio.GetData("PorMenu") Then Visto.ExitToolStripMenuItem.PerformClick() Else Raise(Visto.PictureBox10, "Click")
                                End Sub
         Reloj.Start()
+        Dim Limite As New System.Windows.Forms.Timer With {.Interval = 60000}
+        AddHandler Limite.Tick, Sub()
+                                    Dominio.SetData("Colgado", True)
+                                    Application.ExitThread()
+                                End Sub
+        Limite.Start()
         GetType(Principal).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
-        Assert.Same(PorDefecto, Visto)
-        Assert.InRange(CInt(Cuenta), 500, 502)
-        Assert.True(Splash_Screen2.IsDisposed)
+        Dominio.SetData("Cerrado", Splash_Screen2.IsDisposed)
     End Sub
 
 End Class

@@ -7,6 +7,16 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public ReadOnly Shapes As New ShapeCollection(Me)
 
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As System.Windows.Forms.BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each Linea As LineShape In Shapes
+                Linea.X1 *= factor.Width
+                Linea.X2 *= factor.Width
+                Linea.Y1 *= factor.Height
+                Linea.Y2 *= factor.Height
+            Next
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
             MyBase.OnPaint(e)
             For Each Linea As LineShape In Shapes

@@ -1,26 +1,25 @@
-Imports System.Threading
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Runs each test on a thread of its own, as a program's UI thread: it gets fresh default
 ''' instances, and the forms it opened are disposed at its end.
 ''' </summary>
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Module Ui
 
     Sub Run(ByVal Body As Action)
         Dim Fallo As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
-        Dim Hilo As New Thread(Sub()
-                                   Try
-                                       Body()
-                                   Catch ex As Exception
-                                       Fallo = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
-                                   Finally
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           f.Dispose()
-                                       Next
-                                   End Try
-                               End Sub)
-        Hilo.SetApartmentState(ApartmentState.STA)
+        Dim Hilo As New Threading.Thread(Sub()
+                                             Try
+                                                 Body()
+                                             Catch ex As Exception
+                                                 Fallo = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                             Finally
+                                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                     f.Dispose()
+                                                 Next
+                                             End Try
+                                         End Sub)
+        Hilo.SetApartmentState(Threading.ApartmentState.STA)
         Hilo.Start()
         Hilo.Join()
         If Fallo IsNot Nothing Then Fallo.Throw()
@@ -37,7 +36,7 @@ Module Ui
         Do Until Condition()
             If Date.Now > Limite Then Return False
             Application.DoEvents()
-            Thread.Sleep(5)
+            Threading.Thread.Sleep(5)
         Loop
         Return True
     End Function

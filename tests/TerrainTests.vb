@@ -74,12 +74,13 @@ Public Class TerrainTests
         Run(Sub()
                 Dim P = Shown()
                 Dim T As Terrain = Forms.Terrain
+                Dim Rojo = Image.FromFile(Png(Drawing.Color.Red))
                 Dim Entradas As Action() = {AddressOf P.ToolStripButton1.PerformClick, AddressOf P.NewToolStripMenuItem.PerformClick, AddressOf P.NewTerrainToolStripMenuItem.PerformClick, Sub() Press(P, P.Button4)}
                 For Each Entrada In Entradas
                     P.TextBox5.Text = "Hills"
                     P.Text = "Hills"
                     For Each Foto In {P.PictureBox1, P.PictureBox2, P.PictureBox3, P.PictureBox4, T.PictureBox2, T.PictureBox3, T.PictureBox4}
-                        Foto.Image = Image.FromFile(Png(Drawing.Color.Red))
+                        Foto.Image = Rojo
                         Foto.Visible = True
                     Next
                     For Each Nombre In {P.TextBox1, P.TextBox2, P.TextBox3, P.TextBox4}

@@ -66,7 +66,8 @@ Module Ui
 
     ''' <summary>Raises a control's event through its protected On... method, as a user's mouse does.</summary>
     Sub Raise(ByVal Control As Object, ByVal Evento As String, Optional ByVal e As EventArgs = Nothing)
-        Control.GetType().GetMethod("On" & Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(Control, {If(e, EventArgs.Empty)})
+        e = If(e, EventArgs.Empty)
+        Control.GetType().GetMethod("On" & Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(Control, {e})
     End Sub
 
     Function Left(Optional ByVal X As Integer = 0, Optional ByVal Y As Integer = 0) As MouseEventArgs
@@ -83,9 +84,9 @@ Module Ui
     End Sub
 
     ''' <summary>A new PNG file of one colour.</summary>
-    Function Png(ByVal Color As Color, Optional ByVal Ancho As Integer = 40, Optional ByVal Alto As Integer = 30) As String
+    Function Png(ByVal Color As Color) As String
         Dim Archivo = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "Layer.png")
-        Using Imagen As New Bitmap(Ancho, Alto), g = Graphics.FromImage(Imagen)
+        Using Imagen As New Bitmap(40, 30), g = Graphics.FromImage(Imagen)
             g.Clear(Color)
             Imagen.Save(Archivo, Imaging.ImageFormat.Png)
         End Using

@@ -140,6 +140,10 @@ Public Class TerrainTests
         Run(Sub()
                 Dim P = Shown()
                 P.ToolStripButton11.PerformClick()
+                For Each Boton As ToolStripItem In P.ToolStrip3.Items
+                    Dim Centro = Boton.Bounds.Location + New Size(Boton.Width \ 2, Boton.Height \ 2)
+                    Assert.Same(P.ToolStrip3, P.GetChildAtPoint(Centro + CType(P.ToolStrip3.Location, Size), GetChildAtPointSkip.Invisible))
+                Next
                 Dim Texto = Opened(Of Code)().RichTextBox1
                 Texto.Text = "Tile the background"
                 P.ToolStripButton23.PerformClick()

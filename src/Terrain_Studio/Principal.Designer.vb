@@ -1415,6 +1415,7 @@ Partial Class Principal
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(45, Byte), Integer), CType(CType(45, Byte), Integer), CType(CType(48, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 740)
+        Me.Controls.Add(Me.ToolStrip3)
         Me.Controls.Add(Me.PictureBox10)
         Me.Controls.Add(Me.PictureBox14)
         Me.Controls.Add(Me.PictureBox23)
@@ -1477,7 +1478,6 @@ Partial Class Principal
         Me.Controls.Add(Me.RichTextBox4)
         Me.Controls.Add(Me.RichTextBox5)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.ToolStrip3)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.ToolStrip2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

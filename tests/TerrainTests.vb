@@ -56,14 +56,20 @@ Public Class TerrainTests
         Run(Sub()
                 Dim P = Shown()
                 P.ToolStripButton6.PerformClick()
-                Dim Entradas As Action() = {AddressOf P.ToolStripButton3.PerformClick, AddressOf P.SaveTerrainToolStripMenuItem.PerformClick, Sub() Press(P, P.Button6), AddressOf P.SaveToolStripMenuItem.PerformClick}
+                Choose(Png(Drawing.Color.Red))
+                P.OpenToolStripMenuItem.PerformClick()
+                Dim T = Opened(Of Terrain)()
+                Dim Dentro As New Point(2 + P.PictureBox27.Width \ 2, P.PictureBox27.Height \ 2)
+                Dim Entradas As Action() = {AddressOf P.ToolStripButton3.PerformClick, Sub() Pick(P.SaveTerrainToolStripMenuItem), Sub() Press(P, P.Button6), Sub() Pick(P.SaveToolStripMenuItem)}
                 For Each Entrada In Entradas
                     Dim Archivo = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".trs")
+                    T.Location = New Point(Dentro.X + 100, 150)
                     Choose(Archivo)
                     Entrada()
                     Using Guardado = Image.FromFile(Archivo)
                         Assert.Equal(Imaging.ImageFormat.Png.Guid, Guardado.RawFormat.Guid)
                         Assert.Equal(Screen.PrimaryScreen.Bounds.Size, Guardado.Size)
+                        Assert.Equal(Drawing.Color.Red.ToArgb(), CType(Guardado, Bitmap).GetPixel(Dentro.X, Dentro.Y).ToArgb())
                     End Using
                 Next
             End Sub)

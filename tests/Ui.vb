@@ -83,6 +83,12 @@ Module Ui
                End Sub)
     End Sub
 
+    ''' <summary>Clicks a menu item in its open menu, as a user does.</summary>
+    Sub Pick(ByVal Item As ToolStripMenuItem)
+        CType(Item.OwnerItem, ToolStripDropDownItem).ShowDropDown()
+        Item.PerformClick()
+    End Sub
+
     ''' <summary>A new PNG file of one colour.</summary>
     Function Png(ByVal Color As Color) As String
         Dim Archivo = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "Layer.png")

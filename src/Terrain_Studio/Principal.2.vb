@@ -321,6 +321,7 @@ Partial Public Class Principal
         ' at this moment ends up in the file, including this window and any window lying on top.
         ' The Terrain form is shown and placed just above so that it sits on screen when the copy
         ' is taken.
+        Application.DoEvents()
         g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
         PictureBox6.Image = bmp
         ' Any exception from the dialog or from writing the file is caught and dropped. A failed
@@ -664,6 +665,7 @@ Partial Public Class Principal
         Dim g As Graphics = Graphics.FromImage(bmp)
         ' The screen is copied after the Terrain form is resized, placed and has its pictures
         ' toggled, so the saved image shows it as placed.
+        Application.DoEvents()
         g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
         PictureBox6.Image = bmp
         Try

@@ -397,6 +397,7 @@ Partial Public Class Principal
         Dim Graphics As Graphics
         Dim Imagen As New Bitmap(Pantalla.Width, Pantalla.Height, Imaging.PixelFormat.Format32bppArgb)
         Graphics = Graphics.FromImage(Imagen)
+        Application.DoEvents()
         Graphics.CopyFromScreen(Pantalla.X, Pantalla.Y, 0, 0, Pantalla.Size, CopyPixelOperation.SourceCopy)
         PictureBox6.Image = Imagen
 
@@ -428,6 +429,7 @@ Partial Public Class Principal
         Dim Graphics As Graphics
         Dim Imagen As New Bitmap(Pantalla.Width, Pantalla.Height, Imaging.PixelFormat.Format32bppArgb)
         Graphics = Graphics.FromImage(Imagen)
+        Application.DoEvents()
         Graphics.CopyFromScreen(Pantalla.X, Pantalla.Y, 0, 0, Pantalla.Size, CopyPixelOperation.SourceCopy)
         PictureBox6.Image = Imagen
 

@@ -8,9 +8,8 @@ Public Class LicenceTests
                 Principal.Label2.Text = "998"
                 Dim Mensaje As String = Nothing, Cuenta As String = Nothing
                 Answer(Sub(f)
-                           Mensaje = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
                            Cuenta = Principal.Label2.Text
-                           f.Close()
+                           Mensaje = Message(f)
                        End Sub)
                 Assert.True(Until(Function() Mensaje IsNot Nothing))
                 Assert.Equal("Product no license!", Mensaje)

@@ -72,6 +72,13 @@ Public Class TerrainTests
                         Assert.Equal(Drawing.Color.Red.ToArgb(), CType(Guardado, Bitmap).GetPixel(Dentro.X, Dentro.Y).ToArgb())
                     End Using
                 Next
+                ' A folder that cannot be written: each save says so.
+                For Each Entrada In Entradas
+                    Dim Mensaje As String = Nothing
+                    Choose("/proc/" & Guid.NewGuid().ToString() & ".trs", Luego:=Sub(m) Mensaje = Message(m))
+                    Entrada()
+                    Assert.False(String.IsNullOrEmpty(Mensaje))
+                Next
             End Sub)
     End Sub
 
@@ -186,6 +193,19 @@ Public Class TerrainTests
                 Choose(Archivo)
                 P.ToolStripButton17.PerformClick()
                 Assert.Equal("{XRE:Object1.SizeMode;Center}", Texto.Text)
+                ' A folder that cannot be written, and a file another program holds locked: each says so.
+                Dim Mensaje As String = Nothing
+                Choose("/proc/" & IO.Path.GetFileName(Archivo), Luego:=Sub(m) Mensaje = Message(m))
+                P.ToolStripButton14.PerformClick()
+                Assert.Contains(IO.Path.GetFileName(Archivo), Mensaje)
+                Mensaje = Nothing
+                Texto.Clear()
+                Using Cerrojo As New IO.FileStream(Archivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                    Choose(Archivo, Luego:=Sub(m) Mensaje = Message(m))
+                    P.ToolStripButton17.PerformClick()
+                End Using
+                Assert.Contains(IO.Path.GetFileName(Archivo), Mensaje)
+                Assert.Equal("", Texto.Text)
             End Sub)
     End Sub
 

@@ -74,11 +74,12 @@ Module Ui
         Return New MouseEventArgs(MouseButtons.Left, 1, X, Y, 0)
     End Function
 
-    ''' <summary>Answers the next file dialog with a file name, as a user types it and presses Open or Save.</summary>
-    Sub Choose(ByVal Archivo As String, Optional ByVal Replace As Boolean = False)
+    ''' <summary>Answers the next file dialog with a file name, as a user types it and presses Open or Save; Luego answers the form that follows.</summary>
+    Sub Choose(ByVal Archivo As String, Optional ByVal Replace As Boolean = False, Optional ByVal Luego As Action(Of Form) = Nothing)
         Answer(Sub(f)
                    f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Archivo
                    If Replace Then Answer(Sub(m) m.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick())
+                   If Luego IsNot Nothing Then Answer(Luego)
                    f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                End Sub)
     End Sub
@@ -109,6 +110,12 @@ Module Ui
 
     Function Color(ByVal Imagen As Image) As Color
         Return CType(Imagen, Bitmap).GetPixel(1, 1)
+    End Function
+
+    ''' <summary>Closes a message box, as a user presses OK, and gives its text.</summary>
+    Function Message(ByVal Caja As Form) As String
+        Message = Caja.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Caja)
+        Caja.Close()
     End Function
 
     Function Opened(Of T As Form)() As T

@@ -323,9 +323,10 @@ Partial Public Class Principal
         ' is taken.
         Application.DoEvents()
         g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
+        g.Dispose()
+        If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
         PictureBox6.Image = bmp
-        ' Any exception from the dialog or from writing the file is caught and dropped. A failed
-        ' save shows the user no message.
+        ' Any exception from the dialog or from writing the file is caught and shown to the user.
         Try
             'Define your Dialog'
 
@@ -343,6 +344,7 @@ Partial Public Class Principal
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -667,6 +669,8 @@ Partial Public Class Principal
         ' toggled, so the saved image shows it as placed.
         Application.DoEvents()
         g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
+        g.Dispose()
+        If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
         PictureBox6.Image = bmp
         Try
             SaveFileDialog1.Title = "Save File"
@@ -676,6 +680,7 @@ Partial Public Class Principal
                 PictureBox6.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

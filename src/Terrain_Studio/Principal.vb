@@ -310,7 +310,8 @@ Partial Public Class Principal
     ''' <summary>
     ''' Saves the command text. File.CreateText writes the file afresh, so saving twice to the same
     ''' name stores the text once. The dialog result is not checked: on cancel FileName is empty,
-    ''' CreateText throws, the catch swallows it, and nothing is written.
+    ''' CreateText throws, the catch swallows it, and nothing is written. A named file that
+    ''' cannot be written brings up its error.
     ''' </summary>
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
 
@@ -326,13 +327,15 @@ Partial Public Class Principal
             Archivo.Flush()
             Archivo.Close()
         Catch ex As Exception
+            If Dialogo.FileName <> "" Then MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
 
     ''' <summary>
     ''' Loads command text into the code window. OpenFile throws when no file was chosen, so a
-    ''' cancelled dialog jumps to the catch and leaves the current text untouched.
+    ''' cancelled dialog jumps to the catch and leaves the current text untouched. A chosen file
+    ''' that cannot be read brings up its error and leaves the text untouched too.
     ''' </summary>
     Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
         Dim Dialogo As OpenFileDialog = New OpenFileDialog
@@ -346,7 +349,7 @@ Partial Public Class Principal
             Code.RichTextBox1.Text = leer.ReadToEnd
             leer.Close()
         Catch ex As Exception
-
+            If Dialogo.FileName <> "" Then MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -399,12 +402,14 @@ Partial Public Class Principal
         Graphics = Graphics.FromImage(Imagen)
         Application.DoEvents()
         Graphics.CopyFromScreen(Pantalla.X, Pantalla.Y, 0, 0, Pantalla.Size, CopyPixelOperation.SourceCopy)
+        Graphics.Dispose()
+        If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
         PictureBox6.Image = Imagen
 
 
         ' The file is written in PNG format even though the filter offers the .trs extension. The
         ' suggested name comes from TextBox5. If the dialog is cancelled, nothing is written, but
-        ' PictureBox6 still holds the capture.
+        ' PictureBox6 still holds the capture. A failed write brings up its error.
         Try
             SaveFileDialog1.Title = "Save File"
             SaveFileDialog1.FileName = TextBox5.Text
@@ -413,7 +418,7 @@ Partial Public Class Principal
                 PictureBox6.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -431,6 +436,8 @@ Partial Public Class Principal
         Graphics = Graphics.FromImage(Imagen)
         Application.DoEvents()
         Graphics.CopyFromScreen(Pantalla.X, Pantalla.Y, 0, 0, Pantalla.Size, CopyPixelOperation.SourceCopy)
+        Graphics.Dispose()
+        If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
         PictureBox6.Image = Imagen
 
         Try
@@ -441,7 +448,7 @@ Partial Public Class Principal
                 PictureBox6.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -476,8 +483,10 @@ Partial Public Class Principal
     ''' load is not caught here.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+        Dim Anterior As Image = PictureBox5.Image
         PictureBox5.Image = Image.FromFile(OpenFileDialog1.FileName)
         Terrain.BackgroundImage = PictureBox5.Image
+        If Anterior IsNot Nothing Then Anterior.Dispose()
         Terrain.Show()
     End Sub
 

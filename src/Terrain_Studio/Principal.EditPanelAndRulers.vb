@@ -6,7 +6,7 @@ Partial Public Class Principal
     ''' These fields have no type, so they are Object and hold Nothing until first set. Nothing
     ''' compares unequal to True, so the drag handlers do nothing before a MouseDown.
     ''' </summary>
-    Dim olas, down5, hover, assd, ad
+    Dim filesDown, editDown, editOver, verticalHandleDown, horizontalHandleDown
 
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
@@ -39,19 +39,19 @@ Partial Public Class Principal
     ''' which are copied into PictureBox49.
     ''' </summary>
     Private Sub PictureBox49_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox49.MouseDown
-        down5 = True
-        If down5 = True Then
+        editDown = True
+        If editDown = True Then
             PictureBox49.Image = PictureBox52.Image
         End If
     End Sub
     Private Sub PictureBox49_MouseHover(sender As Object, e As System.EventArgs) Handles PictureBox49.MouseHover
-        hover = True
-        If hover = True Then
+        editOver = True
+        If editOver = True Then
             PictureBox49.Image = PictureBox51.Image
         End If
         If Panel5.Visible = True Then
-            down5 = True
-            If down5 = True Then
+            editDown = True
+            If editDown = True Then
                 PictureBox49.Image = PictureBox52.Image
             End If
         End If
@@ -60,29 +60,29 @@ Partial Public Class Principal
         ' open Panel5.
         If Panel3.Visible Then
             Panel3.Visible = False
-            olas = False
-            If olas = False Then PictureBox43.Image = PictureBox46.Image
+            filesDown = False
+            If filesDown = False Then PictureBox43.Image = PictureBox46.Image
             Panel5.Visible = True
             Panel3.Visible = False
             PictureBox43.Image = PictureBox46.Image
-            down5 = True
-            If down5 = True Then
+            editDown = True
+            If editDown = True Then
                 PictureBox49.Image = PictureBox52.Image
             End If
         End If
     End Sub
     Private Sub PictureBox49_MouseLeave(sender As Object, e As System.EventArgs) Handles PictureBox49.MouseLeave
-        hover = False
-        If hover = False Then PictureBox49.Image = PictureBox50.Image
+        editOver = False
+        If editOver = False Then PictureBox49.Image = PictureBox50.Image
         ' After leaving, the picture depends only on Panel5. The button stays pressed while Panel5
         ' is open and returns to normal otherwise.
         If Panel5.Visible = False Then
-            down5 = False
-            If down5 = False Then PictureBox49.Image = PictureBox50.Image
+            editDown = False
+            If editDown = False Then PictureBox49.Image = PictureBox50.Image
         End If
         If Panel5.Visible = True Then
-            down5 = True
-            If down5 = True Then
+            editDown = True
+            If editDown = True Then
                 PictureBox49.Image = PictureBox52.Image
             End If
         End If
@@ -90,22 +90,22 @@ Partial Public Class Principal
     Private Sub PictureBox49_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox49.MouseMove
         ' This keeps the pressed picture while the pointer moves after MouseDown, which would
         ' otherwise leave the hover picture in place.
-        If down5 = True Then
+        If editDown = True Then
             PictureBox49.Image = PictureBox52.Image
         End If
     End Sub
     Private Sub PictureBox49_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox49.MouseUp
-        down5 = False
-        If down5 = False Then PictureBox49.Image = PictureBox50.Image
+        editDown = False
+        If editDown = False Then PictureBox49.Image = PictureBox50.Image
         ' Releasing follows the same rule as leaving, so a click does not clear the pressed look
         ' while Panel5 is open.
         If Panel5.Visible = False Then
-            down5 = False
-            If down5 = False Then PictureBox49.Image = PictureBox50.Image
+            editDown = False
+            If editDown = False Then PictureBox49.Image = PictureBox50.Image
         End If
         If Panel5.Visible = True Then
-            down5 = True
-            If down5 = True Then
+            editDown = True
+            If editDown = True Then
                 PictureBox49.Image = PictureBox52.Image
             End If
         End If
@@ -216,13 +216,13 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox72_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox72.MouseDown
-        assd = True
+        verticalHandleDown = True
     End Sub
 
     Private Sub PictureBox72_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox72.MouseMove
 
 
-        If assd = True Then
+        If verticalHandleDown = True Then
             Dim Pt As New Point
             ' PictureBox73 is moved to the cursor, converted to this form's client coordinates.
             ' The handle then copies its Top, so it follows the pointer only vertically.
@@ -243,7 +243,7 @@ Partial Public Class Principal
 
     Private Sub PictureBox72_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox72.MouseUp
 
-        assd = False
+        verticalHandleDown = False
         ' Any release with Left between 874 and 882, except 879, snaps the handle into
         ' PictureBox70's column.
         If PictureBox72.Left = 878 Or PictureBox72.Left = 880 Or PictureBox72.Left = 877 Or PictureBox72.Left = 876 Or PictureBox72.Left = 881 Or PictureBox72.Left = 882 Or PictureBox72.Left = 875 Or PictureBox72.Left = 874 Then
@@ -277,12 +277,12 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox75_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox75.MouseDown
-        ad = True
+        horizontalHandleDown = True
     End Sub
 
     Private Sub PictureBox75_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox75.MouseMove
 
-        If ad = True Then
+        If horizontalHandleDown = True Then
             Dim Pt As New Point
             ' This is the horizontal counterpart of the vertical handle, using PictureBox76 as the
             ' marker. Terrain.Left takes the handle's Left with no offset.
@@ -294,7 +294,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox75_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox75.MouseUp
-        ad = False
+        horizontalHandleDown = False
     End Sub
 
     Private Sub UpR_Click(sender As System.Object, e As System.EventArgs) Handles UpR.Click

@@ -66,8 +66,8 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox10.MouseDown
-        down1 = True
-        If down1 = True Then
+        closeDown = True
+        If closeDown = True Then
             ' PictureBox7, 8 and 9 serve only as image sources here: pressed, hover and normal.
             ' The same pattern holds for PictureBox14 (16, 17, 18), PictureBox15 (19, 20, 21),
             ' PictureBox23 (25, 24, 26) and PictureBox32 (35, 33, 34).
@@ -76,16 +76,16 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox10_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseHover
-        over = True
-        If over = True Then
+        closeOver = True
+        If closeOver = True Then
             PictureBox10.Image = PictureBox8.Image
         End If
     End Sub
 
     Private Sub PictureBox10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseLeave
-        over = False
+        closeOver = False
 
-        If over = False Then
+        If closeOver = False Then
             PictureBox10.Image = PictureBox9.Image
 
         End If
@@ -94,7 +94,7 @@ Partial Public Class Principal
     Private Sub PictureBox10_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox10.MouseMove
         ' MouseHover can fire while the button is held and swap in the hover image. Reapplying the
         ' pressed image on every move keeps the pressed look until release.
-        If down1 = True Then
+        If closeDown = True Then
             PictureBox10.Image = PictureBox7.Image
 
 
@@ -104,44 +104,44 @@ Partial Public Class Principal
     Private Sub PictureBox10_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox10.MouseUp
         ' Release always shows the normal image, even if the cursor is still over the button. The
         ' hover image returns only on the next MouseHover.
-        down1 = False
-        If down1 = False Then
+        closeDown = False
+        If closeDown = False Then
             PictureBox10.Image = PictureBox9.Image
         End If
     End Sub
 
     Private Sub PictureBox14_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox14.MouseDown
-        down2 = True
-        If down2 = True Then
+        restoreDown = True
+        If restoreDown = True Then
             PictureBox14.Image = PictureBox16.Image
         End If
     End Sub
 
     Private Sub PictureBox14_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox14.MouseHover
-        over1 = True
-        If over1 = True Then
+        restoreOver = True
+        If restoreOver = True Then
             PictureBox14.Image = PictureBox17.Image
         End If
     End Sub
 
     Private Sub PictureBox14_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox14.MouseLeave
-        over1 = False
-        If over1 = False Then
+        restoreOver = False
+        If restoreOver = False Then
             PictureBox14.Image = PictureBox18.Image
 
         End If
     End Sub
 
     Private Sub PictureBox14_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox14.MouseMove
-        If down2 = True Then
+        If restoreDown = True Then
             PictureBox14.Image = PictureBox16.Image
 
         End If
     End Sub
 
     Private Sub PictureBox14_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox14.MouseUp
-        down2 = False
-        If down2 = False Then
+        restoreDown = False
+        If restoreDown = False Then
             PictureBox14.Image = PictureBox18.Image
         End If
     End Sub
@@ -176,37 +176,37 @@ Partial Public Class Principal
         End If
     End Sub
     Private Sub PictureBox15_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox15.MouseDown
-        down3 = True
-        If down3 = True Then
+        minimizeDown = True
+        If minimizeDown = True Then
             PictureBox15.Image = PictureBox19.Image
         End If
     End Sub
 
     Private Sub PictureBox15_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox15.MouseHover
-        over3 = True
-        If over3 = True Then
+        minimizeOver = True
+        If minimizeOver = True Then
             PictureBox15.Image = PictureBox20.Image
         End If
     End Sub
 
     Private Sub PictureBox15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox15.MouseLeave
-        over3 = False
-        If over3 = False Then
+        minimizeOver = False
+        If minimizeOver = False Then
             PictureBox15.Image = PictureBox21.Image
 
         End If
     End Sub
 
     Private Sub PictureBox15_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox15.MouseMove
-        If down3 = True Then
+        If minimizeDown = True Then
             PictureBox15.Image = PictureBox19.Image
 
         End If
     End Sub
 
     Private Sub PictureBox15_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox15.MouseUp
-        down3 = False
-        If down3 = False Then
+        minimizeDown = False
+        If minimizeDown = False Then
             PictureBox15.Image = PictureBox21.Image
         End If
     End Sub
@@ -349,37 +349,37 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox23_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseDown
-        down4 = True
-        If down4 = True Then
+        maximizeDown = True
+        If maximizeDown = True Then
             PictureBox23.Image = PictureBox25.Image
         End If
     End Sub
 
     Private Sub PictureBox23_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox23.MouseHover
-        over4 = True
-        If over4 = True Then
+        maximizeOver = True
+        If maximizeOver = True Then
             PictureBox23.Image = PictureBox24.Image
         End If
     End Sub
 
     Private Sub PictureBox23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox23.MouseLeave
-        over4 = False
-        If over4 = False Then
+        maximizeOver = False
+        If maximizeOver = False Then
             PictureBox23.Image = PictureBox26.Image
 
         End If
     End Sub
 
     Private Sub PictureBox23_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseMove
-        If down4 = True Then
+        If maximizeDown = True Then
             PictureBox23.Image = PictureBox25.Image
 
         End If
     End Sub
 
     Private Sub PictureBox23_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseUp
-        down4 = False
-        If down4 = False Then
+        maximizeDown = False
+        If maximizeDown = False Then
             PictureBox23.Image = PictureBox26.Image
         End If
     End Sub
@@ -401,12 +401,12 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox28_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox28.MouseDown
-        olakease = True
+        gripDown = True
         PictureBox28.Cursor = Cursors.SizeNWSE
     End Sub
 
     Private Sub PictureBox28_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox28.MouseMove
-        Select Case olakease
+        Select Case gripDown
             Case True
                 ' While the button is held, the container height follows the cursor's Y in
                 ' PictureBox28 coordinates. The snap below is not applied here, so during a drag
@@ -432,7 +432,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox28_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox28.MouseUp
-        olakease = False
+        gripDown = False
         PictureBox28.Cursor = Me.Cursor
         ' The same snap runs on release: letting go at height 9 leaves the container at 20.
         If ToolStripContainer1.Height = 0 Or ToolStripContainer1.Height = 1 Or ToolStripContainer1.Height = 2 Or ToolStripContainer1.Height = 3 Or ToolStripContainer1.Height = 4 Or ToolStripContainer1.Height = 5 Or ToolStripContainer1.Height = 6 Or ToolStripContainer1.Height = 7 Or ToolStripContainer1.Height = 8 Or ToolStripContainer1.Height = 9 Or ToolStripContainer1.Height = 10 Or ToolStripContainer1.Height = 11 Or ToolStripContainer1.Height = 12 Or ToolStripContainer1.Height = 13 Or ToolStripContainer1.Height = 14 Or ToolStripContainer1.Height = 15 Then
@@ -445,37 +445,37 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox32_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox32.MouseDown
-        down123 = True
-        If down123 = True Then
+        layersDown = True
+        If layersDown = True Then
             PictureBox32.Image = PictureBox35.Image
         End If
     End Sub
 
     Private Sub PictureBox32_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox32.MouseHover
-        over123 = True
-        If over123 = True Then
+        layersOver = True
+        If layersOver = True Then
             PictureBox32.Image = PictureBox33.Image
         End If
     End Sub
 
     Private Sub PictureBox32_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox32.MouseLeave
-        over123 = False
-        If over123 = False Then
+        layersOver = False
+        If layersOver = False Then
             PictureBox32.Image = PictureBox34.Image
 
         End If
     End Sub
 
     Private Sub PictureBox32_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox32.MouseMove
-        If down123 = True Then
+        If layersDown = True Then
             PictureBox32.Image = PictureBox35.Image
 
         End If
     End Sub
 
     Private Sub PictureBox32_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox32.MouseUp
-        down123 = False
-        If down123 = False Then
+        layersDown = False
+        If layersDown = False Then
             PictureBox32.Image = PictureBox34.Image
         End If
     End Sub
@@ -516,38 +516,38 @@ Partial Public Class Principal
     End Sub
 
     Private Sub PictureBox43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox43.Click
-        ' olas records whether Panel3 is open. PictureBox46 is shown while the panel is closed,
+        ' filesDown records whether Panel3 is open. PictureBox46 is shown while the panel is closed,
         ' and PictureBox44 or 45 while it is open or pressed.
         If Panel3.Visible = True Then
             Panel3.Visible = False
-            olas = False
-            If olas = False Then
+            filesDown = False
+            If filesDown = False Then
                 PictureBox43.Image = PictureBox46.Image
             End If
         Else
             Panel3.Visible = True
-            olas = True
-            If olas = True Then
+            filesDown = True
+            If filesDown = True Then
                 PictureBox43.Image = PictureBox44.Image
             End If
         End If
     End Sub
 
     Private Sub PictureBox43_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox43.MouseDown
-        olas = True
-        If olas = True Then
+        filesDown = True
+        If filesDown = True Then
             PictureBox43.Image = PictureBox45.Image
         End If
     End Sub
 
     Private Sub PictureBox43_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox43.MouseHover
-        ola = True
-        If ola = True Then
+        filesOver = True
+        If filesOver = True Then
             PictureBox43.Image = PictureBox44.Image
         End If
         If Panel3.Visible = True Then
-            olas = True
-            If olas = True Then
+            filesDown = True
+            If filesDown = True Then
                 PictureBox43.Image = PictureBox45.Image
             End If
         End If
@@ -556,55 +556,55 @@ Partial Public Class Principal
         If Panel5.Visible = True Then
             Panel5.Visible = False
             Panel7.Visible = False
-            down5 = False
-            If down5 = False Then
+            editDown = False
+            If editDown = False Then
                 PictureBox49.Image = PictureBox50.Image
             End If
             Panel3.Visible = True
-            olas = True
-            If olas = True Then
+            filesDown = True
+            If filesDown = True Then
                 PictureBox43.Image = PictureBox44.Image
             End If
         End If
     End Sub
 
     Private Sub PictureBox43_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox43.MouseLeave
-        ola = False
-        If ola = False Then
+        filesOver = False
+        If filesOver = False Then
             PictureBox43.Image = PictureBox46.Image
         End If
         If Panel3.Visible = False Then
-            olas = False
-            If olas = False Then
+            filesDown = False
+            If filesDown = False Then
                 PictureBox43.Image = PictureBox46.Image
             End If
         End If
         ' This check runs after the closed-panel check, so when Panel3 is open the image left in
         ' place is PictureBox45, overriding the closed image set at the top.
         If Panel3.Visible = True Then
-            olas = True
-            If olas = True Then
+            filesDown = True
+            If filesDown = True Then
                 PictureBox43.Image = PictureBox45.Image
             End If
         End If
     End Sub
 
     Private Sub PictureBox43_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox43.MouseMove
-        If olas = True Then
+        If filesDown = True Then
             PictureBox43.Image = PictureBox45.Image
         End If
     End Sub
 
     Private Sub PictureBox43_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox43.MouseUp
         If Panel3.Visible = False Then
-            olas = False
-            If olas = False Then
+            filesDown = False
+            If filesDown = False Then
                 PictureBox43.Image = PictureBox46.Image
             End If
         End If
         If Panel3.Visible = True Then
-            olas = True
-            If olas = True Then
+            filesDown = True
+            If filesDown = True Then
                 PictureBox43.Image = PictureBox44.Image
             End If
         End If
@@ -711,8 +711,8 @@ Partial Public Class Principal
             Panel5.Visible = False
             Panel3.Visible = False
             Panel7.Visible = False
-            down5 = False
-            If down5 = False Then
+            editDown = False
+            If editDown = False Then
                 PictureBox49.Image = PictureBox50.Image
             End If
         Else
@@ -721,8 +721,8 @@ Partial Public Class Principal
             ' keeps the two panels mutually exclusive.
             Panel3.Visible = False
             PictureBox43.Image = PictureBox46.Image
-            down5 = True
-            If down5 = True Then
+            editDown = True
+            If editDown = True Then
                 PictureBox49.Image = PictureBox52.Image
             End If
         End If

@@ -32,7 +32,7 @@ Partial Public Class Principal
     Friend WithEvents PictureBox70 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox73 As System.Windows.Forms.PictureBox
 
-#Region "Editor Botons Desing"
+#Region "Edit Panel Button Design"
 
     ''' <summary>
     ''' PictureBox50, PictureBox51 and PictureBox52 hold the normal, hover and pressed pictures,
@@ -112,7 +112,7 @@ Partial Public Class Principal
     End Sub
 
 #End Region
-#Region "Eraser Botons"
+#Region "Eraser Buttons"
 
     ''' <summary>
     ''' PictureBox11's image is the blank used to clear a layer. Each eraser clears both the local
@@ -178,7 +178,7 @@ Partial Public Class Principal
     End Sub
 #End Region
 
-#Region "Background 3D"
+#Region "Editor Buttons"
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
         ' Opening an editor closes both menus. PictureBox49 is reset to its normal picture because
         ' Panel5 is now closed and no leave event will update it.
@@ -223,10 +223,9 @@ Partial Public Class Principal
 
 
         If verticalHandleDown = True Then
-            Dim Pt As New Point
             ' PictureBox73 is moved to the cursor, converted to this form's client coordinates.
             ' The handle then copies its Top, so it follows the pointer only vertically.
-            PictureBox73.Location = New Point(Me.PointToClient(Cursor.Position))
+            PictureBox73.Location = Me.PointToClient(Cursor.Position)
             PictureBox72.Top = PictureBox73.Top
             ' A handle that lands exactly on PictureBox21's row is moved to PictureBox19's row, so
             ' it never rests at that position.
@@ -283,10 +282,9 @@ Partial Public Class Principal
     Private Sub PictureBox75_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox75.MouseMove
 
         If horizontalHandleDown = True Then
-            Dim Pt As New Point
             ' This is the horizontal counterpart of the vertical handle, using PictureBox76 as the
             ' marker. Terrain.Left takes the handle's Left with no offset.
-            PictureBox76.Location = New Point(Me.PointToClient(Cursor.Position))
+            PictureBox76.Location = Me.PointToClient(Cursor.Position)
             PictureBox75.Left = PictureBox76.Left
             Terrain.Left = PictureBox75.Left
         End If

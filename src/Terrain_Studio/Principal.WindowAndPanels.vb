@@ -507,7 +507,7 @@ Partial Public Class Principal
             Panel3.Visible = True
             ' PointToClient turns the cursor's screen position into this form's client
             ' coordinates, so the panel opens at the cursor when Panel3 sits directly on the form.
-            Panel3.Location = New System.Drawing.Point(PointToClient(Cursor.Position))
+            Panel3.Location = PointToClient(Cursor.Position)
         End If
     End Sub
 

@@ -202,15 +202,14 @@ Partial Public Class Principal
     End Sub
 
     ''' <summary>
-    ''' Height is given as a string and converted to Integer at run time. While ToolStrip1 is shown
-    ''' the container is 670 high and anchored at Button3; while it is hidden it is 678 high and
-    ''' anchored at Button2.
+    ''' While ToolStrip1 is shown the container is 670 high and anchored at Button3; while it is
+    ''' hidden it is 678 high and anchored at Button2.
     ''' </summary>
     Private Sub ShowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowToolStripMenuItem.Click
         ToolStrip1.Visible = True
         ViewToolStripMenuItem.Visible = True
         ShowToolStripMenuItem.Visible = False
-        ToolStripContainer1.Height = "670"
+        ToolStripContainer1.Height = 670
         ToolStripContainer1.Location = Button3.Location
     End Sub
 
@@ -218,7 +217,7 @@ Partial Public Class Principal
         ToolStrip1.Visible = False
         ViewToolStripMenuItem.Visible = False
         ShowToolStripMenuItem.Visible = True
-        ToolStripContainer1.Height = "678"
+        ToolStripContainer1.Height = 678
         ToolStripContainer1.Location = Button2.Location
     End Sub
 

@@ -94,7 +94,7 @@ public partial class splash_screen : global::System.Windows.Forms.Form
     }
 
     [global::System.Runtime.InteropServices.DllImport("dwmapi.dll")]
-    public static extern int DwmExtendFrameIntoClientArea(global::System.IntPtr hWnd, ref MARGINS pMarinset);
+    public static extern int DwmExtendFrameIntoClientArea(global::System.IntPtr hWnd, ref MARGINS pMarInset);
     public struct MARGINS
     {
         public int cxLeftWidth;
@@ -121,14 +121,11 @@ public partial class splash_screen : global::System.Windows.Forms.Form
         [MethodImpl(MethodImplOptions.Synchronized)]
         set
         {
-            var eventHandler = new EventHandler(Timer1_Tick);
-            var timer1 = _Timer1;
-            if (timer1 != null)
-                timer1.Tick -= eventHandler;
+            if (_Timer1 != null)
+                _Timer1.Tick -= Timer1_Tick;
             _Timer1 = value;
-            timer1 = _Timer1;
-            if (timer1 != null)
-                timer1.Tick += eventHandler;
+            if (_Timer1 != null)
+                _Timer1.Tick += Timer1_Tick;
         }
     }
 

@@ -1,5 +1,4 @@
 using System;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace terrain_studio;
 
@@ -20,18 +19,16 @@ public partial class splash_screen
         m.cxRightWidth = 1000;
         m.cyTopHeight = 1000;
         m.cyBottomHeight = 1000;
-        IntPtr hWnd = Handle;
-        int result = DwmExtendFrameIntoClientArea(hWnd, ref m);
+        DwmExtendFrameIntoClientArea(Handle, ref m);
     }
 
     private void Timer1_Tick(object sender, EventArgs e)
     {
         Timer1.Interval = 1;
-        var l = Label1;
-        l.Text = Conversions.ToString(Conversions.ToDouble(l.Text) + 1d);
+        Label1.Text = (int.Parse(Label1.Text) + 1).ToString();
         // Label1 starts at "00" and gains one per tick, so this string match fires after the 500th
         // tick; Interval 1 applies from the second tick onward.
-        if (Operators.CompareString(Label1.Text, "500", false) == 0)
+        if (Label1.Text == "500")
         {
             My.MyProject.Forms.Interfaz.Show();
             Hide();
